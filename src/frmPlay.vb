@@ -28,7 +28,7 @@ Public Class frmPlay
 
     ''' <summary>
     ''' The four Play routines differ only in their frequency bounds. Each one stops the timer and
-    ''' disposes the form at the end, even after an error.
+    ''' closes the form at the end, even after an error.
     ''' </summary>
     Private Sub PlayLowMelody()
         Dim intCtr As Integer
@@ -61,9 +61,9 @@ Public Class frmPlay
         ' stop timer
         tmStart.Stop()
         tmStart.Enabled = False
-        ' Disposing closes the borderless notice. The timer is stopped first so it cannot tick
-        ' again.
-        Me.Dispose()
+        ' Closing ends the notice's ShowDialog and enables frmMain again. The timer is stopped
+        ' first so it cannot tick again.
+        Me.Close()
     End Sub
 
     Private Sub PlayMediumMelody()
@@ -94,7 +94,7 @@ Public Class frmPlay
         ' stop timer
         tmStart.Stop()
         tmStart.Enabled = False
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub PlayHighMelody()
@@ -124,7 +124,7 @@ Public Class frmPlay
         ' stop timer
         tmStart.Stop()
         tmStart.Enabled = False
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub PlayRandomMelody()
@@ -154,6 +154,6 @@ Public Class frmPlay
         ' stop timer
         tmStart.Stop()
         tmStart.Enabled = False
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class

@@ -1,3 +1,6 @@
+' Mono's Windows Forms is not safe to drive from two threads at once.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class MainWindowTests
 
     <Fact>
