@@ -30,7 +30,7 @@ Public Class frmMain
         Me.SecondGradientColor, _
         1, False)
         e.Graphics.FillRectangle(lgbg, New Rectangle(1, 0, PanelHead.Width - 1, PanelHead.Height - 1))
-        e.Dispose()
+        lgbg.Dispose()
     End Sub
 
     Private Sub picStart_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles picStart.MouseLeave

@@ -55,6 +55,7 @@ Public Class frmPlay
             Next
 
         Catch ex As Exception
+            tmStart.Stop()
             MsgBox(Err.Number & ":" & Err.Description)
         End Try
 
@@ -88,6 +89,7 @@ Public Class frmPlay
 
 
         Catch ex As Exception
+            tmStart.Stop()
             MsgBox(Err.Number & ":" & Err.Description)
         End Try
 
@@ -118,6 +120,7 @@ Public Class frmPlay
             Next
 
         Catch ex As Exception
+            tmStart.Stop()
             MsgBox(Err.Number & ":" & Err.Description)
         End Try
 
@@ -148,6 +151,7 @@ Public Class frmPlay
             Next
 
         Catch ex As Exception
+            tmStart.Stop()
             MsgBox(Err.Number & ":" & Err.Description)
         End Try
 
